@@ -139,7 +139,7 @@ Friend Class oFmPlc
 
         'Table speed
         If (Math.Abs(umSim.rShrAngMea) < 0.1 And _
-            Math.Abs(umSim.rShrSpdMea < 1.5)) Then
+            Math.Abs(umSim.rShrSpdMea) < 1.5) Then
             umPlc.rTabSpdRef = umOpi.rTabSpdTar
         Else
             umPlc.rTabSpdRef = 0
