@@ -59,17 +59,24 @@ Public Class PlcTests
         Return False
     End Function
 
-    ' Runs a cut from the Cut touch until bStop holds; returns the valve patterns in the order
-    ' the PLC record passed through them.
-    Private Shared Function Cut(ByVal f As oFmPlc, ByVal bStop As Func(Of utPlc, String, Boolean)) As List(Of String)
-        Dim sSeen As New List(Of String) From {Valves(ReadPlc())}
-        WriteOpi(1, 0, 0)
-        Assert.True(Scan(40, Function()
-                                 Dim u As utPlc = ReadPlc()
-                                 If Valves(u) <> sSeen(sSeen.Count - 1) Then sSeen.Add(Valves(u))
-                                 Return bStop(u, f.oLbHyd(1).Text)
-                             End Function))
-        Return sSeen
+    ' Shows the form on a fresh folder with the shear at rest and these photocells, changes the
+    ' Cut touch and scans until bStop holds; returns the valve patterns in the order the PLC
+    ' record passed through them.
+    Private Shared Function Cut(ByVal bStop As Func(Of oFmPlc, utPlc, Boolean), ByVal ParamArray bPho() As Boolean) As List(Of String)
+        Dim sFolder As String = NewFolder()
+        WriteOpi(0, 0, 0)
+        WriteSim(0, 0, 0, bPho)
+        Using f As oFmPlc = Connect(sFolder)
+            Assert.True(Scan(5, Function() f.oLbCut.Text <> ""))
+            Dim sSeen As New List(Of String) From {Valves(ReadPlc())}
+            WriteOpi(1, 0, 0)
+            Assert.True(Scan(40, Function()
+                                     Dim u As utPlc = ReadPlc()
+                                     If Valves(u) <> sSeen(sSeen.Count - 1) Then sSeen.Add(Valves(u))
+                                     Return bStop(f, u)
+                                 End Function))
+            Return sSeen
+        End Using
     End Function
 
     <Fact>
@@ -118,34 +125,22 @@ Public Class PlcTests
 
     <Fact>
     Public Sub CutRampsShearAndRunsValveScheduleToTheEnd()
-        Dim sFolder As String = NewFolder()
-        WriteOpi(0, 0, 0)
-        WriteSim(0, 0, 0, True, True, False, False)
-        Using f As oFmPlc = Connect(sFolder)
-            Assert.True(Scan(5, Function() f.oLbCut.Text <> ""))
-            Dim rMax As Single
-            Dim bLabelOn As Boolean
-            Dim sSeen As List(Of String) = Cut(f, Function(u, sHyd1)
-                                                       rMax = Math.Max(rMax, u.rShrSpdRef)
-                                                       bLabelOn = bLabelOn Or sHyd1 = " T"
-                                                       Return u.rShrSpdRef = 0 And Valves(u) = "FFF" And rMax > 0
-                                                   End Function)
-            Assert.Equal({"FFF", "TFF", "FTF", "FFF"}, sSeen)
-            Assert.InRange(rMax, 1.4!, 1.5!)
-            Assert.True(bLabelOn)
-        End Using
+        Dim rMax As Single
+        Dim bLabelOn As Boolean
+        Dim sSeen As List(Of String) = Cut(Function(f, u)
+                                               rMax = Math.Max(rMax, u.rShrSpdRef)
+                                               bLabelOn = bLabelOn Or f.oLbHyd(1).Text = " T"
+                                               Return u.rShrSpdRef = 0 And Valves(u) = "FFF" And rMax > 0
+                                           End Function, True, True, False, False)
+        Assert.Equal({"FFF", "TFF", "FTF", "FFF"}, sSeen)
+        Assert.InRange(rMax, 1.4!, 1.5!)
+        Assert.True(bLabelOn)
     End Sub
 
     <Fact>
     Public Sub CutWithCells3And4RunsTheOtherValveSchedule()
-        Dim sFolder As String = NewFolder()
-        WriteOpi(0, 0, 0)
-        WriteSim(0, 0, 0, False, False, True, True)
-        Using f As oFmPlc = Connect(sFolder)
-            Assert.True(Scan(5, Function() f.oLbCut.Text <> ""))
-            Dim sSeen As List(Of String) = Cut(f, Function(u, sHyd1) Valves(u) = "FTT")
-            Assert.Equal({"FFF", "TFF", "FTT"}, sSeen)
-        End Using
+        Dim sSeen As List(Of String) = Cut(Function(f, u) Valves(u) = "FTT", False, False, True, True)
+        Assert.Equal({"FFF", "TFF", "FTT"}, sSeen)
     End Sub
 
     <Fact>
