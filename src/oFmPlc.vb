@@ -71,7 +71,7 @@ Friend Class oFmPlc
     Private Sub oPbApply_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles oPbApply.Click
         'Apply Button
 
-        init((oTxFolder.Text))
+        init(oTxFolder.Text)
         ' The timer starts only after init has been given the path.
         oTm.Enabled = True
 
