@@ -216,18 +216,15 @@ Friend Class oFmPlc
 
     End Sub
     Private Sub smInit()
-        Static mcRateSlow As Single
-        Static rlTmp As Single
-        Static rlAcc As Single
+        Const mcRateSlow As Single = 6.1
+        Dim rlAcc As Single
 
-        mcRateSlow = 6.1
         ' Every timing value depends on the timer interval. With 33 ms, rmTic = 0.033 s and
         ' rmShrAcc = 4*pi*0.033/6.1^2, about 0.0111, added to the shear speed reference each tick.
         ' A later change to oTm.Interval is not picked up.
         rmTic = oTm.Interval / 1000
-        rlTmp = mcRateSlow / rmTic
         rlAcc = 4.0 * pi / mcRateSlow
-        rmShrAcc = rlAcc / rlTmp
+        rmShrAcc = rlAcc / (mcRateSlow / rmTic)
 
     End Sub
 End Class
