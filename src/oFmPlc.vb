@@ -167,7 +167,7 @@ Friend Class oFmPlc
             End If
         End If
 
-        If imCutState > 0.5 Then
+        If imCutState > 0 Then
             ' Trapezoidal profile
             If rsAng < pi Then
                 umPlc.rShrSpdRef = umPlc.rShrSpdRef + rmShrAcc
