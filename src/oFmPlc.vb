@@ -77,7 +77,7 @@ Friend Class oFmPlc
 
     End Sub
     Private Sub oTm_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles oTm.Tick
-        Static iLp As Short
+        Dim iLp As Short
         Static iInit As Short
         With Me
 
